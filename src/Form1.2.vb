@@ -586,6 +586,33 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' In 1.7.10 the colour cd1 is the potion's data value, and a chosen effect (Label30 not "0")
+    ''' follows as a CustomPotionEffects tag. Text1 is the level as the game shows it, so Amplifier
+    ''' is one less; TextBox16 is in seconds and Duration in ticks, 20 a second.
+    ''' </summary>
+    Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
+        If Text1.Text = "" Then
+            Text1.Text = "1"
+        End If
+        If TextBox16.Text = "" Then
+            TextBox16.Text = "1"
+        End If
+        If TextBox17.Text = "" Then
+            MessageBox.Show("プレイヤーを指定してください。", "指定エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+        If TextBox17.Text <> "" Then
+            Dim command As String = "give " & TextBox17.Text & " potion " & z1.Text & " " & cd1.Text
+            If Label30.Text <> "0" Then
+                command = command & " {CustomPotionEffects:[{Id:" & Label30.Text & ",Amplifier:" & (Text1.Text - 1) & ",Duration:" & (TextBox16.Text * 20) & "}]}"
+            End If
+            If CheckBox4.Checked = True Then
+                command = "/" & command
+            End If
+            TextBox14.Text = command
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Selecting any of e1 to e24 clears the rest and enables Text1 and TextBox16. It also stores
     ''' its own number in Label30 as text, "1" here. Unchecking does not disable the two boxes
     ''' again.

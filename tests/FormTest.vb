@@ -34,6 +34,28 @@ Public MustInherit Class FormTest
         Return Not args.Handled
     End Function
 
+    ''' <summary>Whether a person sees the control, on its own tab page brought to the front.</summary>
+    Protected Function Seen(control As Control) As Boolean
+        Main.Show()
+        Dim page = control.Parent
+        While TypeOf page IsNot TabPage
+            page = page.Parent
+        End While
+        Main.TabControl1.SelectedTab = page
+        Return control.Visible
+    End Function
+
+    ''' <summary>Ticks each box after each other one: only the last ticked stays ticked.</summary>
+    Protected Shared Sub AssertOneAtATime(ParamArray boxes As CheckBox())
+        For Each earlier In boxes
+            For Each later In boxes
+                earlier.Checked = True
+                later.Checked = True
+                Assert.Equal({later.Name}, boxes.Where(Function(box) box.Checked).Select(Function(box) box.Name))
+            Next
+        Next
+    End Sub
+
     Private Shared Sub Raise(control As Control, method As String, args As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
     End Sub
