@@ -162,11 +162,11 @@ Partial Public Class Form1
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         If t2.Text <> "" Then
             Clipboard.SetText(t2.Text)
+            Label10.Visible = True
             If so1.Checked = True Then
                 My.Computer.Audio.Play(My.Resources.a, AudioPlayMode.Background)
             End If
         End If
-        Label10.Visible = True
     End Sub
 
     ''' <summary>

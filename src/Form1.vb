@@ -353,11 +353,11 @@ Partial Public Class Form1
 
         ' Without a target (CheckBox8 off), only the amount follows "xp", for example "xp 30" or
         ' "/xp 30".
-        If CheckBox4.Checked = True And TextBox9.Text <= 2147483648 And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
+        If CheckBox4.Checked = True And TextBox9.Text <= 2147483647 And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
             t2.Text = "/xp " & TextBox9.Text
         End If
 
-        If CheckBox4.Checked = False And TextBox9.Text <= 2147483648 And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
+        If CheckBox4.Checked = False And TextBox9.Text <= 2147483647 And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
             t2.Text = "xp " & TextBox9.Text
         End If
 
