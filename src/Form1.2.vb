@@ -58,12 +58,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each comparison below converts the text to a number, so the empty case must come first or
-    ''' the conversion of "" would throw. Values above 48400 become 24200. Values from 24201 to
-    ''' 48400 lose 24200, so 30000 gives 5800 and 24201 gives 1. 24200 itself is kept.
+    ''' Each comparison below converts the text to a number, so text that is not a number, such as
+    ''' "" or ".", must become "0" first or its conversion would throw. Values above 48400 become
+    ''' 24200. Values from 24201 to 48400 lose 24200, so 30000 gives 5800 and 24201 gives 1. 24200
+    ''' itself is kept.
     ''' </summary>
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
-        If TextBox12.Text = "" Then
+        If Not IsNumeric(TextBox12.Text) Then
             TextBox12.Text = "0"
         End If
         If TextBox12.Text < 0 Then
@@ -591,10 +592,10 @@ Partial Public Class Form1
     ''' is one less; TextBox16 is in seconds and Duration in ticks, 20 a second.
     ''' </summary>
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
-        If Text1.Text = "" Then
+        If Not IsNumeric(Text1.Text) Then
             Text1.Text = "1"
         End If
-        If TextBox16.Text = "" Then
+        If Not IsNumeric(TextBox16.Text) Then
             TextBox16.Text = "1"
         End If
         If TextBox17.Text = "" Then

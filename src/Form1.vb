@@ -321,13 +321,13 @@ Partial Public Class Form1
         Dim result2 As DialogResult
 
 
-        If TextBox9.Text = "" Then
+        If Not IsNumeric(TextBox9.Text) Then
             TextBox9.Text = "1"
         End If
 
-        ' The empty check above must run first: these comparisons convert the text to a number,
-        ' and an empty string cannot be converted. Because the key filter allows '.', the text can
-        ' be fractional, so 0.5 becomes "1".
+        ' The check above must run first: these comparisons convert the text to a number, and
+        ' text that is not a number, such as "" or ".", cannot be converted. Because the key
+        ' filter allows '.', the text can be fractional, so 0.5 becomes "1".
         If TextBox9.Text < 1 Then
             TextBox9.Text = "1"
         End If

@@ -105,7 +105,7 @@ Public Class CommandTabTests
 
     <Fact>
     Public Sub TimeWrapsAndNamesDayAndNight()
-        For Each entry In {("", "/time set 0"), ("50000", "/time set 24200"), ("30000", "/time set 5800"), ("1000", "/time set day"), ("13000", "/time set night")}
+        For Each entry In {("", "/time set 0"), (".", "/time set 0"), ("1.2.", "/time set 0"), ("50000", "/time set 24200"), ("30000", "/time set 5800"), ("1000", "/time set day"), ("13000", "/time set night")}
             Main.TextBox12.Text = entry.Item1
             Click(Main.Button18)
             Assert.Equal(entry.Item2, Main.TextBox13.Text)

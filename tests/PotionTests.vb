@@ -29,10 +29,14 @@ Public Class PotionTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyLevelOrTimeCountsAsOne()
+    Public Sub AnEmptyOrDotsOnlyLevelOrTimeCountsAsOne()
         Main.e3.Checked = True
         Main.Text1.Text = ""
         Main.TextBox16.Text = ""
+        Click(Main.Button31)
+        Assert.Equal("/give @p potion 1 0 {CustomPotionEffects:[{Id:3,Amplifier:0,Duration:20}]}", Main.TextBox14.Text)
+        Main.Text1.Text = "."
+        Main.TextBox16.Text = ".."
         Click(Main.Button31)
         Assert.Equal("/give @p potion 1 0 {CustomPotionEffects:[{Id:3,Amplifier:0,Duration:20}]}", Main.TextBox14.Text)
     End Sub

@@ -3,6 +3,9 @@ Public Class XpTests
 
     <Fact>
     Public Sub Button12BuildsTheXpCommandWithAndWithoutATarget()
+        Main.TextBox9.Text = ".."
+        Click(Main.Button12)
+        Assert.Equal("/xp 1", Main.t2.Text)
         Main.TextBox9.Text = "30"
         Click(Main.Button12)
         Assert.Equal("/xp 30", Main.t2.Text)
