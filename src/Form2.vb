@@ -14,11 +14,10 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' This runs for s0; go by the Handles clause, not the method name. The designer ticks s0
-    ''' inside InitializeComponent, so this handler first runs there. That works only because every
-    ''' box and Button2 are created before any property is set.
+    ''' The designer ticks s0 inside InitializeComponent, so this handler first runs there. That
+    ''' works only because every box and Button2 are created before any property is set.
     ''' </summary>
-    Private Sub s1_CheckedChanged(sender As Object, e As EventArgs) Handles s0.CheckedChanged
+    Private Sub s0_CheckedChanged(sender As Object, e As EventArgs) Handles s0.CheckedChanged
         ' Clearing the other boxes raises their own CheckedChanged handlers in turn. A box that is
         ' already clear raises no event, so the cascade stays short.
         If s0.Checked = True Then
@@ -45,10 +44,10 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' This runs for s1. Each handler follows the same pattern and must list all twelve other
-    ''' boxes; one left out could stay ticked beside this one.
+    ''' Each handler follows the same pattern and must list all twelve other boxes; one left out
+    ''' could stay ticked beside this one.
     ''' </summary>
-    Private Sub s2_CheckedChanged(sender As Object, e As EventArgs) Handles s1.CheckedChanged
+    Private Sub s1_CheckedChanged(sender As Object, e As EventArgs) Handles s1.CheckedChanged
         If s1.Checked = True Then
             s0.Checked = False
             s2.Checked = False
@@ -69,7 +68,7 @@ Public Class Form2
         End If
     End Sub
 
-    Private Sub s3_CheckedChanged(sender As Object, e As EventArgs) Handles s2.CheckedChanged
+    Private Sub s2_CheckedChanged(sender As Object, e As EventArgs) Handles s2.CheckedChanged
         If s2.Checked = True Then
             s1.Checked = False
             s0.Checked = False
@@ -90,7 +89,7 @@ Public Class Form2
         End If
     End Sub
 
-    Private Sub s4_CheckedChanged(sender As Object, e As EventArgs) Handles s3.CheckedChanged
+    Private Sub s3_CheckedChanged(sender As Object, e As EventArgs) Handles s3.CheckedChanged
         If s3.Checked = True Then
             s1.Checked = False
             s2.Checked = False
@@ -111,7 +110,7 @@ Public Class Form2
         End If
     End Sub
 
-    Private Sub s5_CheckedChanged(sender As Object, e As EventArgs) Handles s4.CheckedChanged
+    Private Sub s4_CheckedChanged(sender As Object, e As EventArgs) Handles s4.CheckedChanged
         If s4.Checked = True Then
             s1.Checked = False
             s2.Checked = False
@@ -132,7 +131,7 @@ Public Class Form2
         End If
     End Sub
 
-    Private Sub s6_CheckedChanged(sender As Object, e As EventArgs) Handles s5.CheckedChanged
+    Private Sub s5_CheckedChanged(sender As Object, e As EventArgs) Handles s5.CheckedChanged
         If s5.Checked = True Then
             s1.Checked = False
             s2.Checked = False
@@ -154,9 +153,9 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' This runs for s6. The next box is s8, because there is no s7.
+    ''' The next box is s8, because there is no s7.
     ''' </summary>
-    Private Sub s7_CheckedChanged(sender As Object, e As EventArgs) Handles s6.CheckedChanged
+    Private Sub s6_CheckedChanged(sender As Object, e As EventArgs) Handles s6.CheckedChanged
         If s6.Checked = True Then
             s1.Checked = False
             s2.Checked = False
@@ -245,9 +244,9 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' This runs for s12. The list goes from s10 to s12, because there is no s11.
+    ''' The list goes from s10 to s12, because there is no s11.
     ''' </summary>
-    Private Sub s11_CheckedChanged(sender As Object, e As EventArgs) Handles s12.CheckedChanged
+    Private Sub s12_CheckedChanged(sender As Object, e As EventArgs) Handles s12.CheckedChanged
         If s12.Checked = True Then
             s1.Checked = False
             s2.Checked = False
@@ -268,10 +267,7 @@ Public Class Form2
         End If
     End Sub
 
-    ''' <summary>
-    ''' This runs for s13.
-    ''' </summary>
-    Private Sub s12_CheckedChanged(sender As Object, e As EventArgs) Handles s13.CheckedChanged
+    Private Sub s13_CheckedChanged(sender As Object, e As EventArgs) Handles s13.CheckedChanged
         If s13.Checked = True Then
             s1.Checked = False
             s2.Checked = False
@@ -292,10 +288,7 @@ Public Class Form2
         End If
     End Sub
 
-    ''' <summary>
-    ''' This runs for s14.
-    ''' </summary>
-    Private Sub s13_CheckedChanged(sender As Object, e As EventArgs) Handles s14.CheckedChanged
+    Private Sub s14_CheckedChanged(sender As Object, e As EventArgs) Handles s14.CheckedChanged
         If s14.Checked = True Then
             s1.Checked = False
             s2.Checked = False
