@@ -568,10 +568,10 @@ Partial Public Class Form1
 
     '数字
     Private Sub TextBox16_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox16.KeyPress
-        ' This lets through Char.IsNumber characters, "." (&H2E), Escape (&H1B) and Backspace
-        ' (&H8). Char.IsNumber also accepts Unicode numerics beyond 0-9, such as fullwidth digits.
-        ' The "." key is never limited to one use, so "1.2.3" can be typed.
-        If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> CChar(ChrW(&H2E)) And e.KeyChar <> CChar(ChrW(&H1B)) And e.KeyChar <> CChar(ChrW(&H8)) Then
+        ' This lets through Char.IsNumber characters, ".", Escape and Backspace. Char.IsNumber also
+        ' accepts Unicode numerics beyond 0-9, such as fullwidth digits. The "." key is never
+        ' limited to one use, so "1.2.3" can be typed.
+        If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> "."c And e.KeyChar <> ChrW(Keys.Escape) And e.KeyChar <> ChrW(Keys.Back) Then
             ' Marking the key handled drops it before the TextBox inserts it. Only keystrokes are
             ' filtered; text set from code, like the "1" from e24, is never checked.
             e.Handled = True

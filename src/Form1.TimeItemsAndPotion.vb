@@ -36,23 +36,22 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox12_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox12.KeyPress
         '数字と小数点とバックスペース以外の時は、イベントをキャンセルする
-        If Char.IsNumber(e.KeyChar) = False And e.KeyChar <> "." And e.KeyChar <> vbBack And e.KeyChar <> Chr(Keys.Escape) Then
+        If Char.IsNumber(e.KeyChar) = False And e.KeyChar <> "."c And e.KeyChar <> vbBack And e.KeyChar <> Chr(Keys.Escape) Then
             'イベントをキャンセルする
             e.Handled = True
         End If
     End Sub
 
     ''' <summary>
-    ''' Length is compared with the string "6", which VB converts to a number, so this means exactly
-    ''' six characters. "000000" becomes "1", which is short enough to skip the next check. Any
-    ''' other six-character entry becomes "24200". Each new value is under six characters, so the
-    ''' nested TextChanged ends at once.
+    ''' Exactly six characters reset the text: "000000" becomes "1", which is short enough to skip
+    ''' the next check. Any other six-character entry becomes "24200". Each new value is under six
+    ''' characters, so the nested TextChanged ends at once.
     ''' </summary>
     Private Sub TextBox12_TextChanged(sender As Object, e As EventArgs) Handles TextBox12.TextChanged
-        If TextBox12.Text.Length = "6" And TextBox12.Text = "000000" Then
+        If TextBox12.Text.Length = 6 And TextBox12.Text = "000000" Then
             TextBox12.Text = "1"
         End If
-        If TextBox12.Text.Length = "6" Then
+        If TextBox12.Text.Length = 6 Then
             TextBox12.Text = "24200"
         End If
     End Sub

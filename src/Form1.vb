@@ -392,13 +392,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only digits, '.', Escape (27) and Backspace get through. Every other typed character is
+    ''' Only digits, '.', Escape and Backspace get through. Every other typed character is
     ''' discarded before it reaches the box.
     ''' </summary>
     Private Sub TextBox9_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox9.KeyPress
         If Not [Char].IsNumber(e.KeyChar) And
             e.KeyChar <> "."c And
-            e.KeyChar <> ChrW(27) And
+            e.KeyChar <> ChrW(Keys.Escape) And
             e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
