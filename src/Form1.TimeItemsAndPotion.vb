@@ -140,8 +140,7 @@ Partial Public Class Form1
     ''' assigned directly as well. Cancelling the dialog leaves all fonts unchanged.
     ''' </summary>
     Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
-        Dim result As DialogResult = FontDialog1.ShowDialog()
-        If result = DialogResult.OK Then
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
             Me.Font = FontDialog1.Font
             TabPage1.Font = FontDialog1.Font
             TabPage2.Font = FontDialog1.Font

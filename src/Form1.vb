@@ -132,11 +132,7 @@ Partial Public Class Form1
     ''' Cancel leaves every colour unchanged.
     ''' </summary>
     Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        Dim s2 As DialogResult
-
-        s2 = ColorDialog1.ShowDialog()
-
-        If s2 = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Me.BackColor = ColorDialog1.Color
             TabPage1.BackColor = ColorDialog1.Color
@@ -158,11 +154,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
-        Dim s3 As DialogResult
-
-        s3 = ColorDialog1.ShowDialog()
-
-        If s3 = Windows.Forms.DialogResult.OK Then
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Me.ForeColor = ColorDialog1.Color
             TabPage1.ForeColor = ColorDialog1.Color
@@ -317,10 +309,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button12.Click
-        Dim result As DialogResult
-        Dim result2 As DialogResult
-
-
         If Not IsNumeric(TextBox9.Text) Then
             TextBox9.Text = "1"
         End If
@@ -336,52 +324,39 @@ Partial Public Class Form1
             TextBox9.Text = "1"
         End If
 
-        ' 2147483647 is the largest 32-bit signed integer. If the user answers No, the text stays
-        ' above the limit, so the guarded branches below do not run and t2 keeps its previous
-        ' command.
+        ' If the user answers No, the text stays above Integer.MaxValue, so the guarded branches
+        ' below do not run and t2 keeps its previous command.
         If TextBox9.Text >= 2147483648 And CheckBox8.Checked = False Then
-            Dim s As String
-
-            s = "指定できる数の最大値を超えています！" & vbLf & "最大値まで数を下げますか？"
-
-            result = MessageBox.Show(s, "指定エラー", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
-
-            If result = DialogResult.Yes Then
+            If MessageBox.Show("指定できる数の最大値を超えています！" & vbLf & "最大値まで数を下げますか？", "指定エラー", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
                 TextBox9.Text = "2147483647"
             End If
         End If
 
         ' Without a target (CheckBox8 off), only the amount follows "xp", for example "xp 30" or
         ' "/xp 30".
-        If CheckBox4.Checked = True And TextBox9.Text <= 2147483647 And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
+        If CheckBox4.Checked = True And TextBox9.Text <= Integer.MaxValue And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
             t2.Text = "/xp " & TextBox9.Text
         End If
 
-        If CheckBox4.Checked = False And TextBox9.Text <= 2147483647 And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
+        If CheckBox4.Checked = False And TextBox9.Text <= Integer.MaxValue And TextBox9.Text >= 1 And CheckBox8.Checked = False Then
             t2.Text = "xp " & TextBox9.Text
         End If
 
         ' This is the same limit prompt as above, repeated for the case where a target name is
         ' appended.
         If TextBox9.Text >= 2147483648 And CheckBox8.Checked = True Then
-            Dim s As String
-
-            s = "指定できる数の最大値を超えています！" & vbLf & "最大値まで数を下げますか？"
-
-            result2 = MessageBox.Show(s, "指定エラー", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
-
-            If result2 = DialogResult.Yes Then
+            If MessageBox.Show("指定できる数の最大値を超えています！" & vbLf & "最大値まで数を下げますか？", "指定エラー", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
                 TextBox9.Text = "2147483647"
             End If
         End If
 
         ' With a target (CheckBox8 on), the text of t1 is appended after the amount, for example
         ' "xp 30 " plus the name. An empty t1 leaves a trailing space.
-        If CheckBox4.Checked = False And TextBox9.Text <= 2147483647 And TextBox9.Text >= 1 And CheckBox8.Checked = True Then
+        If CheckBox4.Checked = False And TextBox9.Text <= Integer.MaxValue And TextBox9.Text >= 1 And CheckBox8.Checked = True Then
             t2.Text = "xp " & TextBox9.Text & " " & t1.Text
         End If
 
-        If CheckBox4.Checked = True And TextBox9.Text <= 2147483647 And TextBox9.Text >= 1 And CheckBox8.Checked = True Then
+        If CheckBox4.Checked = True And TextBox9.Text <= Integer.MaxValue And TextBox9.Text >= 1 And CheckBox8.Checked = True Then
             t2.Text = "/xp " & TextBox9.Text & " " & t1.Text
         End If
 
