@@ -69,9 +69,7 @@ Partial Public Class Form1
     Private Sub Button37_Click(sender As Object, e As EventArgs) Handles Button37.Click
 
         ' An empty command is never copied, because Clipboard.SetText throws on an empty string.
-        If TextBox15.Text = "" Then
-
-        Else
+        If TextBox15.Text <> "" Then
             Clipboard.SetText(TextBox15.Text)
             ' Background mode returns at once, so the sound does not hold up the form.
             If so1.Checked = True Then My.Computer.Audio.Play(My.Resources.a, AudioPlayMode.Background)
@@ -79,9 +77,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
 
-        If TextBox23.Text = "" Then
-
-        Else
+        If TextBox23.Text <> "" Then
             Clipboard.SetText(TextBox23.Text)
             If so1.Checked = True Then My.Computer.Audio.Play(My.Resources.a, AudioPlayMode.Background)
         End If
