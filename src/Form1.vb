@@ -131,7 +131,7 @@ Partial Public Class Form1
     ''' Both colour buttons share ColorDialog1, so the dialog opens on the last colour picked.
     ''' Cancel leaves every colour unchanged.
     ''' </summary>
-    Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Me.BackColor = ColorDialog1.Color
@@ -153,7 +153,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Me.ForeColor = ColorDialog1.Color
@@ -177,7 +177,7 @@ Partial Public Class Form1
     ''' Label1 works as a hidden 0/1 switch for "always on top". It relies on late-bound conversion:
     ''' "1" + 1 gives 2.
     ''' </summary>
-    Private Sub Button4_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         Label1.Text = Label1.Text + 1
 
         ' The wrap to "0" must come before the checks below, so that a "2" never reaches them.
@@ -298,7 +298,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Only the caption changes here. Every command builder reads CheckBox4 itself when it runs.
     ''' </summary>
-    Private Sub CheckBox4_CheckedChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox4.CheckedChanged
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox4.Checked Then
             CheckBox4.Text = "文頭に / を付ける:オン"
         End If
